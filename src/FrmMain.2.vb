@@ -85,11 +85,11 @@ Partial Public Class FrmMain
                 k = 0
                 strl = ""
                 strs = ""
-                ' Walks back from the last character to the last backslash, prepending each
+                ' Walks back from the last character to the last backslash or slash, prepending each
                 ' character. For example, "C:\a\list.dat" leaves strs as "list.dat".
                 Do While True
                     strl = Mid(args(i), args(i).Length - k, 1)
-                    If strl = "\" Then
+                    If strl = "\" Or strl = "/" Then
                         Exit Do
                     End If
                     strl = strl & strs
@@ -174,7 +174,7 @@ Partial Public Class FrmMain
                     strs = ""
                     Do While True
                         strl = Mid(loadFileName(0), loadFileName(0).Length - k, 1)
-                        If strl = "\" Then
+                        If strl = "\" Or strl = "/" Then
                             Exit Do
                         End If
                         strl = strl & strs

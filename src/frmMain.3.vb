@@ -375,12 +375,12 @@ Partial Public Class FrmMain
                 cnt2 = 0
                 tempchar = ""
                 temp = ""
-                ' Walks back from the last character to the first backslash, building the file
-                ' name, so "C:\data\list.dat" gives "list.dat". This relies on the path containing
-                ' a backslash, which the dialog's full path does.
+                ' Walks back from the last character to the first backslash or slash, building the
+                ' file name, so "C:\data\list.dat" gives "list.dat". This relies on the path containing
+                ' one, which the dialog's full path does.
                 Do
                     tempchar = Mid(OpenFileDialog1.FileName, OpenFileDialog1.FileName.Length - cnt2, 1)
-                    If tempchar = "\" Then Exit Do
+                    If tempchar = "\" Or tempchar = "/" Then Exit Do
                     tempchar = tempchar + temp
                     temp = tempchar
                     cnt2 = cnt2 + 1
@@ -448,7 +448,7 @@ Partial Public Class FrmMain
             temp = ""
             Do
                 tempchar = Mid(programlistname, programlistname.Length - cnt2, 1)
-                If tempchar = "\" Then Exit Do
+                If tempchar = "\" Or tempchar = "/" Then Exit Do
                 tempchar = tempchar + temp
                 temp = tempchar
                 cnt2 = cnt2 + 1
