@@ -279,9 +279,10 @@ Partial Public Class FrmMain
     End Sub
 
     Private Sub LBxProgramList_SelectedIndexChanged(sender As System.Object, e As System.EventArgs) Handles LBxProgramList.SelectedIndexChanged
-        ' A selection makes the next step go in at this index instead of being appended.
-        cntpos = LBxProgramList.SelectedIndex
-        flginsert = True
+        ' A selection makes the next step go in at this index instead of being appended. With no
+        ' row selected (ClearSelected after each step), the next step goes after the last row.
+        flginsert = LBxProgramList.SelectedIndex >= 0
+        cntpos = If(flginsert, LBxProgramList.SelectedIndex, LBxProgramList.Items.Count)
     End Sub
 
     Private Sub BtnListDel_Click(sender As System.Object, e As System.EventArgs) Handles BtnListDel.Click

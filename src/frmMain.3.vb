@@ -92,8 +92,10 @@ Partial Public Class FrmMain
         pstep(cntpos, 6) = NumUDSecond.Value
 
 
+        ' The time row goes in below the zone row: cntpos has moved past it, while the selected
+        ' index stays where it was under Mono.
         If flginsert Then
-            LBxProgramList.Items.Insert(LBxProgramList.SelectedIndex, pstep(cntpos, 0) & "," & pstep(cntpos, 1) & "," & pstep(cntpos, 2) & "," & pstep(cntpos, 3) & "," & pstep(cntpos, 4) & "," & pstep(cntpos, 5) & "," & pstep(cntpos, 6))
+            LBxProgramList.Items.Insert(cntpos, pstep(cntpos, 0) & "," & pstep(cntpos, 1) & "," & pstep(cntpos, 2) & "," & pstep(cntpos, 3) & "," & pstep(cntpos, 4) & "," & pstep(cntpos, 5) & "," & pstep(cntpos, 6))
         Else
             LBxProgramList.Items.Add(pstep(cntpos, 0) & "," & pstep(cntpos, 1) & "," & pstep(cntpos, 2) & "," & pstep(cntpos, 3) & "," & pstep(cntpos, 4) & "," & pstep(cntpos, 5) & "," & pstep(cntpos, 6))
         End If

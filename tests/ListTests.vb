@@ -123,6 +123,23 @@ Public Class ListTests
     End Sub
 
     <Fact>
+    Public Sub StepsGoInAboveAClickedRowThenAfterTheLast()
+        Ui.Run(Sub(f)
+                   f.BtnNewSetting.PerformClick()
+                   f.TabCtrlItem.SelectedIndex = 5
+                   f.BtnProEnd.PerformClick()
+                   f.TabCtrlItem.SelectedIndex = 0
+                   f.LBxProgramList.SelectedIndex = 1
+                   f.NumUDYear.Value = 2027
+                   f.BtnTimeSet.PerformClick()
+                   f.TabCtrlItem.SelectedIndex = 3
+                   f.BtnDelaySet.PerformClick()
+                   Assert.Equal({"start,,,,,,", "zone,0,,,,,", "time,2027," & f.NumUDMonth.Value & "," & f.NumUDDay.Value & "," & f.NumUDHour.Value & "," & f.NumUDMinute.Value & "," & f.NumUDSecond.Value,
+                                 "stop,,,,,,", "wait,1,,,,,"}, Rows(f))
+               End Sub)
+    End Sub
+
+    <Fact>
     Public Sub DoubleClickedRowIsEditedOrRemoved()
         Ui.Run(Sub(f)
                    f.BtnNewSetting.PerformClick()
