@@ -264,6 +264,26 @@ Partial Public Class FrmMain
 
     End Sub
 
+    Private Sub RBZone_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles RBZone.CheckedChanged
+        ' The weekdays and times of the zone are set only while 許可ゾーン設定 is checked.
+        GBxZone.Visible = RBZone.Checked
+        GBxZone.Enabled = RBZone.Checked
+    End Sub
+
+    Private Sub RBApplicationEnd_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles RBApplicationEnd.CheckedChanged
+        ' A URL is ended with its own button, offered only while 終了 is checked.
+        LblCaution.Visible = RBApplicationEnd.Checked
+        LblCaution2.Visible = RBApplicationEnd.Checked
+        BtnURL.Enabled = RBApplicationEnd.Checked
+        BtnURL.Visible = RBApplicationEnd.Checked
+    End Sub
+
+    Private Sub BtnEnd_Click(sender As System.Object, e As System.EventArgs) Handles BtnEnd.Click
+        ' The control box is removed in Load, so this is the way out; closing the main form ends
+        ' the program.
+        Me.Close()
+    End Sub
+
     Private Sub LBxProgramList_DoubleClick(sender As Object, e As System.EventArgs) Handles LBxProgramList.DoubleClick
         Me.WindowState = FormWindowState.Minimized
         ' flgpos is cleared before the wait so a True left over from earlier cannot end it at

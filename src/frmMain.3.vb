@@ -148,6 +148,31 @@ Partial Public Class FrmMain
         LBxProgramList.ClearSelected()
     End Sub
 
+    Private Sub BtnURL_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnURL.Click
+        Dim cnnxt As Integer
+
+        ' Records the end of the URL in TBxApplication, as BtnApplicationSet records "proge".
+        pstep(cntpos, 0) = "urle"
+        pstep(cntpos, 1) = TBxApplication.Text
+        For cnnxt = 2 To 6
+            pstep(cntpos, cnnxt) = ""
+        Next cnnxt
+
+        If flginsert Then
+            LBxProgramList.Items.Insert(LBxProgramList.SelectedIndex, pstep(cntpos, 0) & "," & pstep(cntpos, 1) & "," & pstep(cntpos, 2) & "," & pstep(cntpos, 3) & "," & pstep(cntpos, 4) & "," & pstep(cntpos, 5) & "," & pstep(cntpos, 6))
+        Else
+            LBxProgramList.Items.Add(pstep(cntpos, 0) & "," & pstep(cntpos, 1) & "," & pstep(cntpos, 2) & "," & pstep(cntpos, 3) & "," & pstep(cntpos, 4) & "," & pstep(cntpos, 5) & "," & pstep(cntpos, 6))
+        End If
+        cntpos = cntpos + 1
+
+        BtnProgramStart.Enabled = True
+        BtnSettingSave.Enabled = True
+        TBxProgramListName.Enabled = True
+
+
+        LBxProgramList.ClearSelected()
+    End Sub
+
     Private Sub BtnPosGet_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnPosGet.Click
         Me.WindowState = FormWindowState.Minimized
 

@@ -39,6 +39,27 @@ Public Class ListTests
     End Sub
 
     <Fact>
+    Public Sub TimeSetWithAZoneGivesItsWeekdaysAndTimes()
+        Ui.Run(Sub(f)
+                   f.BtnNewSetting.PerformClick()
+                   Assert.False(f.GBxZone.Visible)
+                   f.RBZone.Checked = True
+                   Assert.True(f.GBxZone.Visible And f.GBxZone.Enabled)
+                   f.CBMon.Checked = True
+                   f.CBWed.Checked = True
+                   f.CBFri.Checked = True
+                   f.NumUDTHour.Value = 9
+                   f.NumUDEHour.Value = 17
+                   f.NumUDEMinute.Value = 30
+                   f.BtnTimeSet.PerformClick()
+                   Assert.Equal("zone,1,1010100,090000,173000,,", Rows(f)(1))
+                   Assert.StartsWith("time,", Rows(f)(2))
+                   f.RBNone.Checked = True
+                   Assert.False(f.GBxZone.Visible Or f.GBxZone.Enabled)
+               End Sub)
+    End Sub
+
+    <Fact>
     Public Sub MonthLimitsTheDayByTheLeapRule()
         Ui.Run(Sub(f)
                    For Each leap In {New With {.Year = 2024, .Days = 29}, New With {.Year = 2023, .Days = 28},
@@ -71,6 +92,30 @@ Public Class ListTests
                    f.RBApplicationEnd.Checked = True
                    f.BtnApplicationSet.PerformClick()
                    Assert.Equal({"start,,,,,,", "prog," & script & ",,,,,", "proge," & script & ",,,,,"}, Rows(f))
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub UrlEndGivesItsRowAndIsOfferedOnlyWithEndChecked()
+        Ui.Run(Sub(f)
+                   f.BtnNewSetting.PerformClick()
+                   f.TabCtrlItem.SelectedIndex = 1
+                   Assert.False(f.BtnURL.Visible Or f.LblCaution.Visible)
+                   f.RBApplicationEnd.Checked = True
+                   Assert.True(f.BtnURL.Visible And f.BtnURL.Enabled And f.LblCaution.Visible And f.LblCaution2.Visible)
+                   f.TBxApplication.Text = "https://example.com/"
+                   f.BtnURL.PerformClick()
+                   Assert.Equal({"start,,,,,,", "urle,https://example.com/,,,,,"}, Rows(f))
+                   f.RBApplicationStart.Checked = True
+                   Assert.False(f.BtnURL.Visible Or f.LblCaution2.Visible)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub EndClosesTheMainWindow()
+        Ui.Run(Sub(f)
+                   f.BtnEnd.PerformClick()
+                   Assert.True(f.IsDisposed)
                End Sub)
     End Sub
 
