@@ -486,4 +486,80 @@ Partial Public Class FrmMain
 
     End Sub
 
+    Private Sub BtnProgramStart_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnProgramStart.Click
+        Dim cnt1 As Integer
+        Dim zoneon As Boolean = False
+        Dim zoneflags As String = ""
+        Dim zonefrom As String = ""
+        Dim zoneto As String = ""
+        Dim starttime, tnow As DateTime
+        Dim clock As String
+        Dim started As New Dictionary(Of String, System.Diagnostics.Process)
+        Dim proc As System.Diagnostics.Process = Nothing
+
+        ' The list box is what is saved, read, edited and inserted into, so pstep is read back from
+        ' it first.
+        For cnt1 = 0 To LBxProgramList.Items.Count - 1
+            PstepSet(LBxProgramList, cnt1)
+        Next cnt1
+
+        Me.WindowState = FormWindowState.Minimized
+        For cnt1 = 0 To LBxProgramList.Items.Count - 1
+            Select Case pstep(cnt1, 0)
+                Case "zone"
+                    ' With "1", the time row after it also waits for a flagged weekday (Monday
+                    ' first) and a time of day from field 3 to field 4, both as HHMMSS.
+                    zoneon = (pstep(cnt1, 1) = "1")
+                    zoneflags = pstep(cnt1, 2)
+                    zonefrom = pstep(cnt1, 3)
+                    zoneto = pstep(cnt1, 4)
+                Case "time"
+                    starttime = New DateTime(pstep(cnt1, 1), pstep(cnt1, 2), pstep(cnt1, 3), pstep(cnt1, 4), pstep(cnt1, 5), pstep(cnt1, 6))
+                    Do
+                        tnow = DateTime.Now
+                        clock = Format(tnow, "HHmmss")
+                        If tnow >= starttime And (Not zoneon Or (Mid(zoneflags, Weekday(tnow, FirstDayOfWeek.Monday), 1) = "1" And clock >= zonefrom And clock <= zoneto)) Then Exit Do
+                        Wait(1)
+                    Loop
+                Case "prog"
+                    ' Started as BtnApplicationSet starts it, and kept by the row's text for urle.
+                    started(pstep(cnt1, 1)) = System.Diagnostics.Process.Start(pstep(cnt1, 1))
+                    Wait(150)
+                    MoveWindow(GetDesktopWindow, 0, 0, wwidth, whigh, 1)
+                Case "proge"
+                    For Each proc In System.Diagnostics.Process.GetProcessesByName(Path.GetFileNameWithoutExtension(pstep(cnt1, 1)))
+                        proc.Kill()
+                    Next
+                Case "urle"
+                    ' Ends the process that a prog row of this run started for the URL, if one is
+                    ' still running.
+                    If started.TryGetValue(pstep(cnt1, 1), proc) AndAlso proc IsNot Nothing AndAlso Not proc.HasExited Then proc.Kill()
+                Case "mouse"
+                    ' The row holds the position scaled to 1024x768, as BtnPosGet shows it.
+                    Cursor.Position = New Point(pstep(cnt1, 2) * xratio, pstep(cnt1, 3) * yratio)
+                    Select Case pstep(cnt1, 1)
+                        Case "leftdown"
+                            mouse_event(&H2, 0, 0, 0, IntPtr.Zero)
+                        Case "leftup"
+                            mouse_event(&H4, 0, 0, 0, IntPtr.Zero)
+                        Case "rightdown"
+                            mouse_event(&H8, 0, 0, 0, IntPtr.Zero)
+                        Case "rightup"
+                            mouse_event(&H10, 0, 0, 0, IntPtr.Zero)
+                        Case "middown"
+                            mouse_event(&H20, 0, 0, 0, IntPtr.Zero)
+                        Case "midup"
+                            mouse_event(&H40, 0, 0, 0, IntPtr.Zero)
+                    End Select
+                Case "wait"
+                    Wait(pstep(cnt1, 1))
+                Case "charset"
+                    SendKeys.SendWait(pstep(cnt1, 1))
+                Case "stop"
+                    Exit For
+            End Select
+        Next cnt1
+        Me.WindowState = FormWindowState.Normal
+    End Sub
+
 End Class
