@@ -13,6 +13,9 @@ Module Ui
     Private ReadOnly uiThread As Thread = StartThread()
 
     Private Function StartThread() As Thread
+        ' Mono's file dialogs fall back to the desktop folder while the program's own folder is
+        ' missing, and then refuse every typed name if that is missing too.
+        Directory.CreateDirectory(Environment.GetFolderPath(Environment.SpecialFolder.DesktopDirectory))
         Dim t As New Thread(Sub()
                                 Application.SetUnhandledExceptionMode(UnhandledExceptionMode.ThrowException)
                                 Do
