@@ -284,6 +284,9 @@ Partial Public Class FrmMain
         Dim cnnxt As Integer
 
 
+        ' Ends insert mode first: Items.Clear drops a clicked row without raising
+        ' SelectedIndexChanged, and the start row below is added, not inserted.
+        LBxProgramList.ClearSelected()
         LBxProgramList.Items.Clear()
 
 

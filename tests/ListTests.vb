@@ -15,8 +15,10 @@ Public Class ListTests
     End Sub
 
     <Fact>
-    Public Sub NewListHoldsItsStartRow()
+    Public Sub NewListHoldsItsStartRowEvenAfterARowWasClicked()
         Ui.Run(Sub(f)
+                   f.BtnNewSetting.PerformClick()
+                   f.LBxProgramList.SelectedIndex = 0
                    f.BtnNewSetting.PerformClick()
                    Assert.Equal({"start,,,,,,"}, Rows(f))
                    Assert.True(f.BtnSettingSave.Enabled)
