@@ -289,6 +289,9 @@ Partial Public Class FrmMain
         ' flgpos is cleared before the wait so a True left over from earlier cannot end it at
         ' once.
         flgpos = False
+        ' The list box still holds the mouse from this double-click; under Mono, moving it to
+        ' FrmEdit would then drag the selection to another row before 修正完了 reads it.
+        LBxProgramList.Capture = False
         FrmEdit.Show()
 
         ' Blocks here, still pumping messages, until flgpos becomes True.

@@ -195,10 +195,10 @@ Public Class ListTests
                    f.BtnProEnd.PerformClick()
                    DoubleClickRow(f, 1, Sub(edit)
                                             edit.TBxEdit.Text = "wait,7,,,,,"
-                                            edit.BtnEdit.PerformClick()
+                                            Click(edit.BtnEdit)
                                         End Sub)
                    Assert.Equal({"start,,,,,,", "wait,7,,,,,", "stop,,,,,,"}, Rows(f))
-                   DoubleClickRow(f, 2, Sub(edit) edit.BtnDel.PerformClick())
+                   DoubleClickRow(f, 2, Sub(edit) Click(edit.BtnDel))
                    Assert.Equal({"start,,,,,,", "wait,7,,,,,"}, Rows(f))
                End Sub)
     End Sub

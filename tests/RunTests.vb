@@ -73,11 +73,11 @@ Public Class RunTests
                    f.BtnApplicationSet.PerformClick()
                    DoubleClickRow(f, 1, Sub(edit)
                                             edit.TBxEdit.Text = "prog," & byUrl
-                                            edit.BtnEdit.PerformClick()
+                                            Click(edit.BtnEdit)
                                         End Sub)
                    DoubleClickRow(f, 3, Sub(edit)
                                             edit.TBxEdit.Text = "prog," & byName
-                                            edit.BtnEdit.PerformClick()
+                                            Click(edit.BtnEdit)
                                         End Sub)
                    f.BtnProgramStart.PerformClick()
                End Sub)

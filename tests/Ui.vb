@@ -73,12 +73,23 @@ Module Ui
     End Sub
 
     ''' <summary>
-    ''' Clicks row i of the list and double-clicks it; act gets FrmEdit once it is up.
+    ''' Double-clicks row i of the list with the mouse; act gets FrmEdit once it is up, and this
+    ''' returns once FrmEdit has closed.
     ''' </summary>
     Sub DoubleClickRow(f As FrmMain, i As Integer, act As Action(Of FrmEdit))
-        f.LBxProgramList.SelectedIndex = i
-        Later(300, Sub() act(AutoEvents.My.MyProject.Forms.FrmEdit))
-        GetType(Control).GetMethod("OnDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f.LBxProgramList, {EventArgs.Empty})
+        Later(1000, Sub() act(AutoEvents.My.MyProject.Forms.FrmEdit))
+        flgpos = False
+        Click(f.LBxProgramList, f.LBxProgramList.GetItemRectangle(i), 2)
+        Do
+            Application.DoEvents()
+        Loop Until flgpos
+    End Sub
+
+    ''' <summary>Clicks the middle of area (all of control by default) with the mouse.</summary>
+    Sub Click(control As Control, Optional area As Rectangle = Nothing, Optional times As Integer = 1)
+        If area.IsEmpty Then area = control.ClientRectangle
+        Dim p = control.PointToScreen(New Point(area.X + area.Width \ 2, area.Y + area.Height \ 2))
+        Process.Start("xdotool", "mousemove " & p.X & " " & p.Y & " click --repeat " & times & " --delay 80 1")
     End Sub
 
     Function Rows(f As FrmMain) As String()
