@@ -29,7 +29,7 @@ Module Ui
 
     ''' <summary>
     ''' Starts the main window afresh, as the program starts it (FrmMain_Load runs), hands it to
-    ''' body on the program's thread, and rethrows what body throws.
+    ''' body on the program's thread, disposes it, and rethrows what body throws.
     ''' </summary>
     Sub Run(body As Action(Of FrmMain))
         Dim failure As ExceptionDispatchInfo = Nothing
@@ -38,7 +38,12 @@ Module Ui
                        Try
                            AutoEvents.My.MyProject.Forms.FrmMain = Nothing
                            AutoEvents.My.MyProject.Forms.FrmMain.Show()
-                           body(AutoEvents.My.MyProject.Forms.FrmMain)
+                           Try
+                               body(AutoEvents.My.MyProject.Forms.FrmMain)
+                           Finally
+                               ' Left open, the form would be finalized at exit, after its fonts.
+                               AutoEvents.My.MyProject.Forms.FrmMain = Nothing
+                           End Try
                        Catch ex As Exception
                            failure = ExceptionDispatchInfo.Capture(ex)
                        End Try
@@ -107,6 +112,8 @@ Module ArgumentStart
         Later(3000, Sub()
                         Console.WriteLine(AutoEvents.My.MyProject.Forms.FrmMain.TBxProgramListName.Text)
                         Console.WriteLine(String.Join("|", Rows(AutoEvents.My.MyProject.Forms.FrmMain)))
+                        ' Disposed now, not by a finalizer at exit; Close would leave a message box waiting.
+                        AutoEvents.My.MyProject.Forms.FrmMain = Nothing
                         Environment.Exit(0)
                     End Sub)
         AutoEvents.My.MyProject.Application.Run(args)
