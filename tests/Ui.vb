@@ -36,9 +36,8 @@ Module Ui
         Dim done As New ManualResetEventSlim()
         bodies.Add(Sub()
                        Try
-                           AutoEvents.My.MyProject.Forms.FrmMain = Nothing
-                           AutoEvents.My.MyProject.Forms.FrmMain.Show()
                            Try
+                               AutoEvents.My.MyProject.Forms.FrmMain.Show()
                                body(AutoEvents.My.MyProject.Forms.FrmMain)
                            Finally
                                ' Left open, the form would be finalized at exit, after its fonts.
