@@ -85,9 +85,10 @@ Partial Public Class FrmMain
                 k = 0
                 strl = ""
                 strs = ""
-                ' Walks back from the last character to the last backslash or slash, prepending each
-                ' character. For example, "C:\a\list.dat" leaves strs as "list.dat".
-                Do While True
+                ' Walks back from the last character to the last backslash or slash, or to the first
+                ' character, prepending each character. For example, "C:\a\list.dat" leaves strs as
+                ' "list.dat", and "list.dat" stays whole.
+                Do While k < args(i).Length
                     strl = Mid(args(i), args(i).Length - k, 1)
                     If strl = "\" Or strl = "/" Then
                         Exit Do
@@ -172,7 +173,7 @@ Partial Public Class FrmMain
                     k = 0
                     strl = ""
                     strs = ""
-                    Do While True
+                    Do While k < loadFileName(0).Length
                         strl = Mid(loadFileName(0), loadFileName(0).Length - k, 1)
                         If strl = "\" Or strl = "/" Then
                             Exit Do
@@ -309,8 +310,9 @@ Partial Public Class FrmMain
     End Sub
 
     Private Sub BtnListDel_Click(sender As System.Object, e As System.EventArgs) Handles BtnListDel.Click
-        ' Removes only the list row; pstep keeps its data.
-        LBxProgramList.Items.RemoveAt(cntpos)
+        ' Removes only the selected list row; pstep keeps its data. With no row selected (flginsert
+        ' False) nothing is removed.
+        If flginsert Then LBxProgramList.Items.RemoveAt(cntpos)
     End Sub
 
     Private Sub BtnProEnd_Click(sender As System.Object, e As System.EventArgs) Handles BtnProEnd.Click

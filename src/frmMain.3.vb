@@ -111,6 +111,7 @@ Partial Public Class FrmMain
     Private Sub BtnApplicationSet_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnApplicationSet.Click
         Dim wapptitle As Int64
         Dim cnnxt As Integer
+        Dim app As System.Diagnostics.Process
 
         If RBApplicationStart.Checked = True Then
             pstep(cntpos, 0) = "prog"
@@ -133,9 +134,11 @@ Partial Public Class FrmMain
 
             ' The application is also started now, while an end step is only recorded. The row has
             ' already been added, so it stays in the list if Process.Start throws.
-            System.Diagnostics.Process.Start(TBxApplication.Text)
+            app = System.Diagnostics.Process.Start(TBxApplication.Text)
             Wait(150)
-            wapptitle = GetDesktopWindow
+            ' The started program's main window. Process.Start gives Nothing where the shell hands
+            ' the name to a program already running, and a program that has ended has no window.
+            If app IsNot Nothing AndAlso Not app.HasExited Then wapptitle = app.MainWindowHandle
             MoveWindow(wapptitle, 0, 0, wwidth, whigh, 1)
         End If
 
@@ -183,11 +186,12 @@ Partial Public Class FrmMain
         FrmCover.Show()
         Do
             Application.DoEvents()
-            pos_x = CInt(pos_x / xratio)
-            pos_y = CInt(pos_y / yratio)
-            TBxPosX.Text = pos_x
-            TBxPosY.Text = pos_y
         Loop Until flgposget
+        ' Scaled once, after the click has set the screen position.
+        pos_x = CInt(pos_x / xratio)
+        pos_y = CInt(pos_y / yratio)
+        TBxPosX.Text = pos_x
+        TBxPosY.Text = pos_y
 
     End Sub
 
@@ -441,7 +445,12 @@ Partial Public Class FrmMain
         Dim spath As String
         spath = "C:\Program Files\AutoEvents\"
         If System.IO.Directory.Exists(spath) = False Then
-            System.IO.Directory.CreateDirectory(spath)
+            Try
+                System.IO.Directory.CreateDirectory(spath)
+            Catch ex As UnauthorizedAccessException
+                ' A user without the right to make it there still saves: the dialog then opens in
+                ' its own default folder.
+            End Try
         End If
 
         ' ダイアログのデフォルトファイル名を設定する
@@ -525,10 +534,11 @@ Partial Public Class FrmMain
                         Wait(1)
                     Loop
                 Case "prog"
-                    ' Started as BtnApplicationSet starts it, and kept by the row's text for urle.
+                    ' Started and placed as BtnApplicationSet does it, and kept by the row's text for urle.
                     started(pstep(cnt1, 1)) = System.Diagnostics.Process.Start(pstep(cnt1, 1))
                     Wait(150)
-                    MoveWindow(GetDesktopWindow, 0, 0, wwidth, whigh, 1)
+                    proc = started(pstep(cnt1, 1))
+                    If proc IsNot Nothing AndAlso Not proc.HasExited Then MoveWindow(proc.MainWindowHandle, 0, 0, wwidth, whigh, 1)
                 Case "proge"
                     For Each proc In System.Diagnostics.Process.GetProcessesByName(Path.GetFileNameWithoutExtension(pstep(cnt1, 1)))
                         proc.Kill()

@@ -1,17 +1,11 @@
 /* Stand-in for Windows' user32.dll, which Linux lacks: a small library that Mono loads for the
  * Declares of Lib "user32" in src/FrmMain.vb (built as libuser32.so, found through LD_LIBRARY_PATH).
- * Each prints its call on standard error. GetDesktopWindow and MoveWindow only answer success;
+ * Each prints its call on standard error. MoveWindow only answers success;
  * mouse_event presses and releases buttons for real, through the X server's XTest extension. */
 #include <stdio.h>
 #include <stdint.h>
 #include <X11/Xlib.h>
 #include <X11/extensions/XTest.h>
-
-int GetDesktopWindow(void)
-{
-    fprintf(stderr, "GetDesktopWindow()\n");
-    return 1;
-}
 
 int MoveWindow(intptr_t hwnd, int x, int y, int nWidth, int nHeight, int bRepaint)
 {

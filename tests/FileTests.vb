@@ -23,6 +23,15 @@ Public Class FileTests
                    f.BtnSettingRead.PerformClick()
                    Assert.Equal({"start,,,,,,", "charset,こんにちは,,,,,"}, Rows(f))
                    Assert.Equal("autoevents-saved.dat", f.TBxProgramListName.Text)
+
+                   ' Started where the program's folder may not be made, as / for a user.
+                   File.Delete(saved)
+                   Dim here = Environment.CurrentDirectory
+                   Environment.CurrentDirectory = "/sys"
+                   Answer(saved)
+                   f.BtnSettingSave.PerformClick()
+                   Environment.CurrentDirectory = here
+                   Assert.Equal({"start,,,,,,", "charset,こんにちは,,,,,"}, File.ReadAllLines(saved, shiftJis))
                End Sub)
     End Sub
 
@@ -48,12 +57,14 @@ Public Class FileTests
         File.WriteAllLines(other, {"wait,1,,,,,"}, shiftJis)
         Assert.Equal({"autoevents-argument.dat", "start,,,,,,|charset,こんにちは,,,,,"}, StartWith("/tmp/notes.txt", list))
         Assert.Equal({"データファイルではありません。"}, StartWith(other))
+        Assert.Equal({"autoevents-argument.dat", "start,,,,,,|charset,こんにちは,,,,,"}, StartWith("autoevents-argument.dat"))
     End Sub
 
-    ''' <summary>Starts the program in a process of its own with args; what ArgumentStart prints.</summary>
+    ''' <summary>Starts the program in a process of its own with args, in the temporary folder; what ArgumentStart prints.</summary>
     Private Function StartWith(ParamArray args As String()) As String()
         Dim info As New ProcessStartInfo("mono", """" & GetType(Ui).Assembly.Location & """ " & String.Join(" ", args)) With {
-            .UseShellExecute = False, .RedirectStandardOutput = True, .StandardOutputEncoding = Text.Encoding.UTF8}
+            .UseShellExecute = False, .RedirectStandardOutput = True, .StandardOutputEncoding = Text.Encoding.UTF8,
+            .WorkingDirectory = Path.GetTempPath()}
         Using p = Process.Start(info)
             Return p.StandardOutput.ReadToEnd().TrimEnd(vbLf).Split(vbLf)
         End Using

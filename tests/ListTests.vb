@@ -127,13 +127,21 @@ Public Class ListTests
                    f.BtnNewSetting.PerformClick()
                    f.TabCtrlItem.SelectedIndex = 2
                    Dim screen = Windows.Forms.Screen.PrimaryScreen.Bounds
-                   Later(1000, Sub() Process.Start("xdotool", "mousemove " & screen.Width \ 2 & " " & screen.Height \ 2 & " click 1"))
+                   Dim clickMiddle As Action = Sub() Process.Start("xdotool", "mousemove " & screen.Width \ 2 & " " & screen.Height \ 2 & " click 1")
+                   Later(1000, clickMiddle)
                    f.BtnPosGet.PerformClick()
                    Assert.Equal("512", f.TBxPosX.Text)
                    Assert.Equal("384", f.TBxPosY.Text)
                    f.RBRightDown.Checked = True
                    f.BtnMouseDataSet.PerformClick()
                    Assert.Equal({"start,,,,,,", "mouse,rightdown,512,384,,,"}, Rows(f))
+                   ' The ratios as Load sets them on an 800x600 screen: the next capture is scaled once.
+                   xratio = 800 / 1024
+                   yratio = 600 / 768
+                   Later(1000, clickMiddle)
+                   f.BtnPosGet.PerformClick()
+                   Assert.Equal("819", f.TBxPosX.Text)
+                   Assert.Equal("655", f.TBxPosY.Text)
                End Sub)
     End Sub
 
@@ -210,6 +218,8 @@ Public Class ListTests
                    f.TabCtrlItem.SelectedIndex = 5
                    f.BtnProEnd.PerformClick()
                    f.LBxProgramList.SelectedIndex = 0
+                   f.BtnListDel.PerformClick()
+                   Assert.Equal({"stop,,,,,,"}, Rows(f))
                    f.BtnListDel.PerformClick()
                    Assert.Equal({"stop,,,,,,"}, Rows(f))
                End Sub)
