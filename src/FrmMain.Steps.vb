@@ -69,8 +69,8 @@ Partial Public Class FrmMain
                 cdts = cdts & "0"
             End If
             pstep(cntpos, 2) = cdts
-            pstep(cntpos, 3) = StrRight("0" & NumUDTHour.Value, 2) & StrRight("0" & NumUDTMinute.Value, 2) & StrRight("0" & NumUDTSecond.Value, 2)
-            pstep(cntpos, 4) = StrRight("0" & NumUDEHour.Value, 2) & StrRight("0" & NumUDEMinute.Value, 2) & StrRight("0" & NumUDESecond.Value, 2)
+            pstep(cntpos, 3) = Strings.Right("0" & NumUDTHour.Value, 2) & Strings.Right("0" & NumUDTMinute.Value, 2) & Strings.Right("0" & NumUDTSecond.Value, 2)
+            pstep(cntpos, 4) = Strings.Right("0" & NumUDEHour.Value, 2) & Strings.Right("0" & NumUDEMinute.Value, 2) & Strings.Right("0" & NumUDESecond.Value, 2)
             pstep(cntpos, 5) = ""
             pstep(cntpos, 6) = ""
             If flginsert Then

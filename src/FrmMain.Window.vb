@@ -99,7 +99,7 @@ Partial Public Class FrmMain
                 Loop
 
                 'フォルダネームの分解
-                If StrRight(strs, 3) = "dat" Or StrRight(strs, 3) = "DAT" Then
+                If Strings.Right(strs, 3) = "dat" Or Strings.Right(strs, 3) = "DAT" Then
                     loadFileName(datcnt) = args(i)
                     datcnt = datcnt + 1
                 End If

@@ -22,13 +22,6 @@ Module ModFunc
     End Sub
 
     ''' <summary>
-    ''' The n rightmost characters of s; a form's own Right property hides Strings.Right there.
-    ''' </summary>
-    Public Function StrRight(ByVal s As String, ByVal n As Integer) As String
-        Return Microsoft.VisualBasic.Right(s, n)
-    End Function
-
-    ''' <summary>
     ''' Splits the list box row at index on its commas back into pstep(index, 0 to 6); fields past
     ''' the seventh are dropped, as the readers in FrmMain drop them.
     ''' </summary>
