@@ -196,7 +196,7 @@ Partial Public Class FrmMain
         End If
     End Sub
 
-    Private Sub Timer1_Tick_1(sender As System.Object, e As System.EventArgs) Handles Timer1.Tick
+    Private Sub Timer1_Tick(sender As System.Object, e As System.EventArgs) Handles Timer1.Tick
         nTimeCnt = nTimeCnt + 1
     End Sub
 
