@@ -109,7 +109,7 @@ Partial Public Class FrmMain
     End Sub
 
     Private Sub BtnApplicationSet_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnApplicationSet.Click
-        Dim wapptitle As Int64
+        Dim wapphandle As IntPtr
         Dim cnnxt As Integer
         Dim app As System.Diagnostics.Process
 
@@ -138,8 +138,8 @@ Partial Public Class FrmMain
             Wait(150)
             ' The started program's main window. Process.Start gives Nothing where the shell hands
             ' the name to a program already running, and a program that has ended has no window.
-            If app IsNot Nothing AndAlso Not app.HasExited Then wapptitle = app.MainWindowHandle
-            MoveWindow(wapptitle, 0, 0, wwidth, whigh, 1)
+            If app IsNot Nothing AndAlso Not app.HasExited Then wapphandle = app.MainWindowHandle
+            MoveWindow(wapphandle, 0, 0, wwidth, whigh, 1)
         End If
 
 
