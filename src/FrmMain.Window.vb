@@ -1,4 +1,3 @@
-Imports AutoEvents.Modfunc
 Partial Public Class FrmMain
     Inherits System.Windows.Forms.Form
 
